@@ -22,9 +22,8 @@ Public Class RuleTests
                    form.btn_AddRow.PerformClick()
                    form.btn_AddRow.PerformClick()
                    ' A credit row: negative price and VAT, so the amount to pay drops below zero.
-                   For Each cell In {Tuple.Create(3, "-149,00"), Tuple.Create(9, "-20000,00")}
-                       form.ListView1.Items(0).SubItems(cell.Item1).Text = cell.Item2
-                   Next
+                   form.ListView1.Items(0).SubItems(3).Text = "-149,00"
+                   form.ListView1.Items(0).SubItems(9).Text = "-20000,00"
                    ' A row with nothing left and no price.
                    form.ListView1.Items(1).SubItems(3).Text = "0,00"
                    form.ListView1.Items(1).SubItems(7).Text = "0,00"
