@@ -119,10 +119,10 @@ Public Class frmOrder
         ' parse and uses '.' as the decimal point. So the sample row's 50,00 and 52.00 give 50 −
         ' 52 = −2,00 in column 7.
         For i = 0 To ListView1.Items.Count - 1
-            ' Branches are tried in order. If either the remaining qty or the unit price is
-            ' positive the row goes yellow, and red or green is reached only when neither is
-            ' positive. Comparing text with a number converts the text with the current culture.
-            If (ListView1.Items(i).SubItems.Item(7).Text > 0 Or ListView1.Items(i).SubItems.Item(3).Text > 0) Then
+            ' Branches are tried in order. The row goes yellow only when both the remaining qty
+            ' and the unit price are positive; else a negative one turns it red, and a zero one
+            ' green. Comparing text with a number converts the text with the current culture.
+            If (ListView1.Items(i).SubItems.Item(7).Text > 0 And ListView1.Items(i).SubItems.Item(3).Text > 0) Then
                 ' Unless this is off, the sub-item colours and fonts set next are ignored and the
                 ' whole row uses the item's style.
                 ListView1.Items(i).UseItemStyleForSubItems = False

@@ -141,7 +141,7 @@ Public Class JobTests
                    Assert.Equal("1", texts(0))
                    Assert.InRange(CInt(texts(1)), 0, 99999)
                    Assert.Equal({"TOALETTPAPPER KATRIN BASIC 360", "149,00", "ST", "50,00", "52.00", "-2,00", "25,00", "1862,50", "9312,50", "Ingen information"}, texts.Skip(2))
-                   Assert.Equal(Color.Yellow, row.SubItems(7).BackColor)
+                   Assert.Equal(Color.LightSalmon, row.SubItems(7).BackColor)
                    Assert.Equal({"7450,00", "25,00", "1862,50", "9312,50", "9312,50"}, {form.btn_OrderAmountBeforeTax.Text, form.btn_OrderTaxProcent.Text, form.btn_OrderTaxAmount.Text, form.btn_OrderAmountAfterTax.Text, form.btn_OrderAmountTotal.Text})
                    Assert.Equal(Color.Green, form.btn_OrderAmountTotal.BackColor)
                End Sub)

@@ -19,21 +19,24 @@ Public Class RuleTests
     <Fact>
     Public Sub AddRow_RecoloursEveryRowAndTotalByItsSign()
         OnForm(Sub(form)
-                   form.btn_AddRow.PerformClick()
-                   form.btn_AddRow.PerformClick()
+                   For i As Integer = 1 To 3
+                       form.btn_AddRow.PerformClick()
+                   Next
                    ' A credit row: negative price and VAT, so the amount to pay drops below zero.
                    form.ListView1.Items(0).SubItems(3).Text = "-149,00"
                    form.ListView1.Items(0).SubItems(9).Text = "-20000,00"
                    ' A row with nothing left and no price.
                    form.ListView1.Items(1).SubItems(3).Text = "0,00"
                    form.ListView1.Items(1).SubItems(7).Text = "0,00"
+                   ' A row with some left to deliver.
+                   form.ListView1.Items(2).SubItems(7).Text = "2,00"
                    form.btn_AddRow.PerformClick()
                    Dim rows = form.ListView1.Items
                    Assert.Equal({Color.LightSalmon, Color.Red}, {rows(0).SubItems(7).BackColor, rows(0).SubItems(3).ForeColor})
                    Assert.Equal({Color.LimeGreen, Color.Black}, {rows(1).SubItems(7).BackColor, rows(1).SubItems(3).ForeColor})
                    Assert.Equal({Color.Yellow, Color.Black}, {rows(2).SubItems(7).BackColor, rows(2).SubItems(3).ForeColor})
                    Assert.False(rows(0).UseItemStyleForSubItems)
-                   Assert.Equal("-16275,00", form.btn_OrderAmountTotal.Text)
+                   Assert.Equal("-6962,50", form.btn_OrderAmountTotal.Text)
                    Assert.Equal(Color.Red, form.btn_OrderAmountTotal.BackColor)
                End Sub)
     End Sub
