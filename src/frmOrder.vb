@@ -288,7 +288,7 @@ Public Class frmOrder
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_OrderRefInput.Click
+    Private Sub btn_OrderRefInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_OrderRefInput.Click
         Dim userInput As String = InputBox("Ange referenstext (Rek. Nr, Köpare, osv.)", "Referenstext", btn_OrderRefInput.Text)
         ' InputBox returns an empty string on Cancel, so cancelling clears the field. The same
         ' holds for the client fields below.
