@@ -687,7 +687,7 @@ Partial Class frmOrder
         'mnuOrderStatus
         '
         Me.mnuOrderStatus.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOrderStatusNew, Me.mnuOrderStatusRunning, Me.mnuOrderStatusClosed})
-        Me.mnuOrderStatus.Name = "mnuDeliveryCompany"
+        Me.mnuOrderStatus.Name = "mnuOrderStatus"
         Me.mnuOrderStatus.Size = New System.Drawing.Size(170, 70)
         '
         'mnuOrderStatusNew
@@ -711,7 +711,7 @@ Partial Class frmOrder
         'mnuOrderPriority
         '
         Me.mnuOrderPriority.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOrderPriorityNormal, Me.mnuOrderPriorityQuick})
-        Me.mnuOrderPriority.Name = "mnuDeliveryCompany"
+        Me.mnuOrderPriority.Name = "mnuOrderPriority"
         Me.mnuOrderPriority.Size = New System.Drawing.Size(136, 48)
         '
         'mnuOrderPriorityNormal
@@ -729,7 +729,7 @@ Partial Class frmOrder
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2})
-        Me.ContextMenuStrip1.Name = "mnuDeliveryCompany"
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(136, 48)
         '
         'ToolStripMenuItem1
