@@ -33,7 +33,7 @@ Public Class frmOrder
         'Generate OrderCheckId
         btn_OrderCheckId.Text = btn_OrderId.Text
         'Generate OrderSignature
-        btn_OrderSignature.Text = System.Environment.UserName.ToString
+        btn_OrderSignature.Text = System.Environment.UserName
 
 
         'Set Label Properties in picTop
@@ -50,7 +50,7 @@ Public Class frmOrder
         ' into 36×36.
         PictureBox1.BackColor = Color.Transparent
         PictureBox1.BringToFront()
-        PictureBox1.Size = New Point(36, 36)
+        PictureBox1.Size = New Size(36, 36)
         PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         PictureBox1.Location = New Point(4, 7)
 
@@ -83,7 +83,7 @@ Public Class frmOrder
         Randomize() 'VBMATH
         ' li is reused as the loop variable further down, so after the total loops it no longer
         ' refers to the new row.
-        Dim li As New ListViewItem
+        Dim li As ListViewItem
         'row
         Dim nextRow As Integer = ListView1.Items.Count + 1
         ' Row numbers start at 1 from the current count. Sub-item indexes follow the column order:
@@ -107,7 +107,7 @@ Public Class frmOrder
         'taxProcent
         li.SubItems.Add("25,00")
         'tax
-        li.SubItems.Add(Format(li.SubItems(3).Text * li.SubItems(5).Text * li.SubItems(8).Text / "100", "0.00"))
+        li.SubItems.Add(Format(li.SubItems(3).Text * li.SubItems(5).Text * li.SubItems(8).Text / 100, "0.00"))
         'rowSum
         li.SubItems.Add(Format(li.SubItems(3).Text * li.SubItems(5).Text + li.SubItems(9).Text, ".00"))
         'rowNotes
